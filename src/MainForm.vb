@@ -2,6 +2,13 @@ Public Class MainForm
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtColumnName.CanSelect.Equals(True)
+        ' Mono lays out a ToolStripTextBox at its inner TextBox's preferred width (0 while empty)
+        ' and ignores the item's Size. The boxes get their designer widths as MinimumSize here,
+        ' after the form's auto-scaling, which would widen them past their slots.
+        txtTableName.TextBox.MinimumSize = New Size(140, 0)
+        txtSavePath.TextBox.MinimumSize = New Size(300, 0)
+        txtColumnName.TextBox.MinimumSize = New Size(170, 0)
+        txtType.TextBox.MinimumSize = New Size(150, 0)
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
@@ -18,7 +25,7 @@ Public Class MainForm
         lstColumns.Items.Add(ITEM)
         txtColumnName.Clear()
         ' Focus returns to the name box so the next column can be typed straight away.
-        txtColumnName.Select()
+        txtColumnName.Focus()
     End Sub
 
     Private Sub StringToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StringToolStripMenuItem.Click
