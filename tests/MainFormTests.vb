@@ -21,18 +21,22 @@ Public Class MainFormTests
         Directory.Delete(folder, True)
     End Sub
 
-    ' Clicks the item while a timer waits for the message box that the click opens, closes it
-    ' and returns the box's text.
-    Private Function ClickThroughDialog(item As ToolStripItem) As String
+    ' Clicks the item while a timer waits for the dialog that the click opens and hands it to
+    ' answer once; a dialog left open is closed, and a message box's text is returned.
+    Private Function ClickThroughDialog(item As ToolStripItem, Optional answer As Action(Of Form) = Nothing) As String
         Dim shown As String = Nothing
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
                     Dim dialog = Application.OpenForms.Cast(Of Form)().ToList().FirstOrDefault(Function(f) f IsNot form)
                     If dialog Is Nothing Then Return
-                    timer.Stop()
-                    shown = CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog))
-                    dialog.Close()
+                    If answer IsNot Nothing Then
+                        answer(dialog)
+                        answer = Nothing
+                    Else
+                        shown = CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(dialog))
+                        dialog.Close()
+                    End If
                 End Sub
             timer.Start()
             item.PerformClick()
@@ -60,6 +64,18 @@ Public Class MainFormTests
         Dim table = XDocument.Load(schemaPath).Descendants(xs + "element").Single(Function(e) e.@name = "orders")
         Dim columns = table.Descendants(xs + "element").ToDictionary(Function(e) e.@name, Function(e) e.@type)
         Assert.Equal(New Dictionary(Of String, String) From {{"id", "xs:int"}, {"placed", "xs:dateTime"}}, columns)
+    End Sub
+
+    <Fact>
+    Public Sub InfoShowsTheAboutBoxAndOkClosesIt()
+        Dim about As AboutForm = Nothing
+        ClickThroughDialog(form.btnInfo,
+            Sub(dialog)
+                about = CType(dialog, AboutForm)
+                about.btnOK.PerformClick()
+            End Sub)
+
+        Assert.Equal(DialogResult.OK, about.DialogResult)
     End Sub
 
 End Class
