@@ -130,7 +130,7 @@ Public Class MainForm
 
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
         Dim fAbout As New AboutForm
-        fAbout.ShowDialog()
+        fAbout.ShowDialog(Me)
     End Sub
 
 End Class
