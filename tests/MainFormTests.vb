@@ -51,19 +51,64 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub BuildWritesTheTableAndItsTypedColumns()
+    Public Sub BuildWritesTheTableWithEachTypeOfTheDropDown()
         Dim schemaPath = Path.Combine(folder, "orders.xsd")
         form.txtTableName.Text = "orders"
-        AddColumn("id", form.IntegerToolStripMenuItem)
-        AddColumn("placed", form.DateTimeToolStripMenuItem)
+        form.txtColumnName.Text = "untyped"
+        form.btnAddToList.PerformClick()
+        For Each type As ToolStripItem In form.ToolStripDropDownButton1.DropDownItems
+            AddColumn("c" & type.Text, type)
+        Next
         form.txtSavePath.Text = schemaPath
 
         Assert.Equal("Operation Succesfully!", ClickThroughDialog(form.btnBuild))
 
         Dim xs As XNamespace = "http://www.w3.org/2001/XMLSchema"
+        Dim msdata As XNamespace = "urn:schemas-microsoft-com:xml-msdata"
         Dim table = XDocument.Load(schemaPath).Descendants(xs + "element").Single(Function(e) e.@name = "orders")
-        Dim columns = table.Descendants(xs + "element").ToDictionary(Function(e) e.@name, Function(e) e.@type)
-        Assert.Equal(New Dictionary(Of String, String) From {{"id", "xs:int"}, {"placed", "xs:dateTime"}}, columns)
+        Dim columns = table.Descendants(xs + "element").ToDictionary(Function(e) e.@name, Function(e) If(e.Attribute(msdata + "DataType")?.Value, e.@type))
+        Assert.Equal(New Dictionary(Of String, String) From {
+            {"untyped", "xs:string"}, {"cBoolean", "xs:boolean"}, {"cByte", "xs:unsignedByte"},
+            {"cDate", "xs:dateTime"}, {"cDateTime", "xs:dateTime"}, {"cDecimal", "xs:decimal"},
+            {"cDouble", "xs:double"}, {"cImage", GetType(Drawing.Image).AssemblyQualifiedName},
+            {"cInteger", "xs:int"}, {"cSingle", "xs:float"}, {"cString", "xs:string"}}, columns)
+    End Sub
+
+    <Fact>
+    Public Sub AddToListShowsNameAndTypeAndClearsTheName()
+        AddColumn("price", form.DecimalToolStripMenuItem)
+
+        Dim row = form.lstColumns.Items.Cast(Of ListViewItem)().Single()
+        Assert.Equal({"price", "Decimal"}, row.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
+        Assert.Equal("", form.txtColumnName.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BrowseSavesTheChosenNameAsXsd()
+        Dim chosen = Path.Combine(folder, "orders")
+        ClickThroughDialog(form.btnBrowse,
+            Sub(dialog)
+                dialog.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = chosen
+                dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Save").PerformClick()
+            End Sub)
+
+        Assert.Equal(chosen & ".xsd", form.txtSavePath.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BuildRefusesWithoutTableNameColumnsOrSavePath()
+        form.txtSavePath.Text = Path.Combine(folder, "orders.xsd")
+        AddColumn("id", form.IntegerToolStripMenuItem)
+        Assert.Equal("Please set a table name for your project!", ClickThroughDialog(form.btnBuild))
+
+        form.txtTableName.Text = "orders"
+        form.lstColumns.Items.Clear()
+        Assert.Equal("Please add 1 or more columns to the list!", ClickThroughDialog(form.btnBuild))
+
+        AddColumn("id", form.IntegerToolStripMenuItem)
+        form.txtSavePath.Clear()
+        Assert.StartsWith("System.ArgumentException", ClickThroughDialog(form.btnBuild))
+        Assert.Empty(Directory.GetFileSystemEntries(folder))
     End Sub
 
     <Fact>
