@@ -14,8 +14,8 @@ Public Class MainForm
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         If (sfdSchema.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             ' The dialog's AddExtension is False, so the extension comes only from here: a name
-            ' entered as "orders" is saved as "orders.xsd".
-            txtSavePath.Text = sfdSchema.FileName & ".xsd"
+            ' entered as "orders" is saved as "orders.xsd", and one that already ends in .xsd is kept.
+            txtSavePath.Text = If(sfdSchema.FileName.EndsWith(".xsd", StringComparison.OrdinalIgnoreCase), sfdSchema.FileName, sfdSchema.FileName & ".xsd")
         End If
     End Sub
 

@@ -85,18 +85,21 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub BrowseSavesTheChosenNameAsXsd()
-        Dim chosen = Path.Combine(folder, "orders")
-        ClickThroughDialog(form.btnBrowse,
-            Sub(dialog)
-                dialog.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = chosen
-                dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Save").PerformClick()
-            End Sub)
+        ' Mono's dialog opens in the last folder it saved, which an earlier run may have deleted.
+        form.sfdSchema.InitialDirectory = folder
+        For Each chosen In {"orders", "orders.xsd"}
+            ClickThroughDialog(form.btnBrowse,
+                Sub(dialog)
+                    dialog.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(folder, chosen)
+                    dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Save").PerformClick()
+                End Sub)
 
-        Assert.Equal(chosen & ".xsd", form.txtSavePath.Text)
+            Assert.Equal(Path.Combine(folder, "orders.xsd"), form.txtSavePath.Text)
+        Next
     End Sub
 
     <Fact>
-    Public Sub BuildRefusesWithoutTableNameColumnsOrSavePath()
+    Public Sub BuildRefusesWithoutTableNameColumnsOrSavePathOrWithARepeatedColumn()
         form.txtSavePath.Text = Path.Combine(folder, "orders.xsd")
         AddColumn("id", form.IntegerToolStripMenuItem)
         Assert.Equal("Please set a table name for your project!", ClickThroughDialog(form.btnBuild))
