@@ -78,14 +78,14 @@ Public Class MainForm
 
         ' The DataSet is new, so this table is always at index 0, which the loop relies on.
         ds.Tables.Add(txtTableName.Text)
-        For Each i As ListViewItem In lstColumns.Items
-            ' SubItems(0) holds the column name and SubItems(1) the type text, in the order
-            ' btnAddToList adds them. Column names must be unique within the table; Columns.Add
-            ' rejects a repeat.
-            ds.Tables(0).Columns.Add(i.SubItems(0).Text, RetriveType(i.SubItems(1).Text))
-        Next
-
         Try
+            For Each i As ListViewItem In lstColumns.Items
+                ' SubItems(0) holds the column name and SubItems(1) the type text, in the order
+                ' btnAddToList adds them. Column names must be unique within the table; Columns.Add
+                ' rejects a repeat, and the Catch shows that exception.
+                ds.Tables(0).Columns.Add(i.SubItems(0).Text, RetriveType(i.SubItems(1).Text))
+            Next
+
             ' The save path is not checked before building; if Browse was never used it is empty,
             ' and the resulting exception is shown by the Catch.
             ds.WriteXmlSchema(txtSavePath.Text)

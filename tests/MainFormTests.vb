@@ -111,6 +111,10 @@ Public Class MainFormTests
         AddColumn("id", form.IntegerToolStripMenuItem)
         form.txtSavePath.Clear()
         Assert.StartsWith("System.ArgumentException", ClickThroughDialog(form.btnBuild))
+
+        form.txtSavePath.Text = Path.Combine(folder, "orders.xsd")
+        AddColumn("id", form.StringToolStripMenuItem)
+        Assert.StartsWith("System.Data.DuplicateNameException", ClickThroughDialog(form.btnBuild))
         Assert.Empty(Directory.GetFileSystemEntries(folder))
     End Sub
 
