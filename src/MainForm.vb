@@ -131,6 +131,7 @@ Public Class MainForm
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
         Dim fAbout As New AboutForm
         fAbout.ShowDialog(Me)
+        fAbout.Dispose()
     End Sub
 
 End Class
